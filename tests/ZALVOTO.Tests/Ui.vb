@@ -50,11 +50,19 @@ Module Ui
 
     ''' <summary>A status strip label, or a menu entry at any depth of the strip at the top.</summary>
     Function Item(form As Form, name As String) As ToolStripItem
-        For Each strip As ToolStrip In {form.Controls("ToolStrip1"), form.Controls("StatusStrip1")}
-            Dim found = strip.Items.Find(name, True)
-            If found.Length > 0 Then Return found(0)
+        Dim strips = {form.Controls("ToolStrip1"), form.Controls("StatusStrip1")}.Cast(Of ToolStrip)()
+        Return Flatten(strips.SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)())).First(Function(i) i.Name = name)
+    End Function
+
+    Private Iterator Function Flatten(items As IEnumerable(Of ToolStripItem)) As IEnumerable(Of ToolStripItem)
+        For Each entry In items
+            Yield entry
+            If TypeOf entry Is ToolStripDropDownItem Then
+                For Each child In Flatten(DirectCast(entry, ToolStripDropDownItem).DropDownItems.Cast(Of ToolStripItem)())
+                    Yield child
+                Next
+            End If
         Next
-        Throw New ArgumentException("no item " & name)
     End Function
 
     ''' <summary>
