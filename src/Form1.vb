@@ -140,8 +140,13 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
-
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        ' Neustarten-Button
+        Try
+            Process.Start("shutdown.exe", "/r /t 0")
+        Catch ex As Exception
+            MessageBox.Show("Fehler beim Neustarten des PCs: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs)
@@ -371,6 +376,15 @@ Public Class Form1
             Process.Start("C:\Program Files\RustDesk\RustDesk.exe")
         Catch ex As Exception
             MessageBox.Show("Fehler beim Starten des RustDesk: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
+        ' Ausschalten-Button
+        Try
+            Process.Start("shutdown.exe", "/s /t 0")
+        Catch ex As Exception
+            MessageBox.Show("Fehler beim Herunterfahren des PCs: " & ex.Message)
         End Try
     End Sub
 
