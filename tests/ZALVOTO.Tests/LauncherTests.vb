@@ -29,6 +29,8 @@ Public Class LauncherTests
     Public Shared ReadOnly Property Programs As New TheoryData(Of String, String) From {
         {"Button2", "taskmgr"},
         {"Button4", "mstsc"},
+        {"Button5", "shutdown.exe /r /t 0"},
+        {"Button3", "shutdown.exe /s /t 0"},
         {"CMDToolStripMenuItem1", "CMD"},
         {"CMDAdministratorToolStripMenuItem", "cmd.exe"},
         {"PowershellToolStripMenuItem1", "powershell.exe"},
