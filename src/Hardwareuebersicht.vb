@@ -29,7 +29,7 @@ Public Class Hardwareuebersicht
 
         ' Mainboard-Infos abrufen
         For Each obj As ManagementObject In New ManagementObjectSearcher("SELECT * FROM Win32_BaseBoard").Get()
-            RichTextBox1.AppendText("Mainboard: " & obj("Manufacturer").ToString() & " - " & obj("Product").ToString() & Environment.NewLine)
+            RichTextBox1.AppendText("Mainboard: " & Convert.ToString(obj("Manufacturer")) & " - " & Convert.ToString(obj("Product")) & Environment.NewLine)
         Next
 
         ' BIOS-Informationen abrufen

@@ -1,7 +1,7 @@
 ' Stand-in for WMI (System.Management), which Windows provides and Mono only stubs out. It holds
 ' just the members that ZALVOTO calls and answers their queries from this machine's own data:
 ' /proc, /etc/os-release and the DMI data under /sys. A class whose source is absent yields no
-' object. Only used where the program is not built on Windows.
+' object, but for the board. Only used where the program is not built on Windows.
 
 ''' <summary>Runs one WQL query: SELECT ... FROM class [WHERE Property='value'].</summary>
 Public Class ManagementObjectSearcher
@@ -61,10 +61,9 @@ Public Class ManagementObjectSearcher
                     Yield New ManagementObject(New Dictionary(Of String, Object) From {{"Capacity", capacity}})
                 Next
             Case "win32_baseboard"
-                Dim manufacturer = Dmi("board_vendor"), product = Dmi("board_name")
-                If manufacturer IsNot Nothing AndAlso product IsNot Nothing Then
-                    Yield New ManagementObject(New Dictionary(Of String, Object) From {{"Manufacturer", manufacturer}, {"Product", product}})
-                End If
+                ' As in WMI, the board is there even where it names no maker or product (often so
+                ' in virtual machines): those values are then Nothing.
+                Yield New ManagementObject(New Dictionary(Of String, Object) From {{"Manufacturer", Dmi("board_vendor")}, {"Product", Dmi("board_name")}})
             Case "win32_bios"
                 Dim version = Dmi("bios_version")
                 If version IsNot Nothing Then Yield New ManagementObject(New Dictionary(Of String, Object) From {{"SMBIOSBIOSVersion", version}})

@@ -22,6 +22,8 @@ Public Class WmiTests
                          Dim window = Application.OpenForms.OfType(Of Hardwareuebersicht)().Single()
                          Dim lines = Text(window, "RichTextBox1")
                          Assert.Matches("(?m)^Prozessor: \S.*$", lines)
+                         ' Also where the board names no maker or product, as in many virtual machines.
+                         Assert.Matches("(?m)^Mainboard: ", lines)
                          Assert.Matches("(?m)^Betriebssystem: \S.* (32|64)-bit$", lines)
                      End Sub)
     End Sub
