@@ -84,6 +84,8 @@ Public Class Form1
                 Dim buildLabEx = regKey.GetValue("BuildLabEx")
                 If productName IsNot Nothing Then
                     osVersionString = productName.ToString()
+                    ' Windows 11 keeps "Windows 10" in ProductName; its builds start at 22000.
+                    If Val(buildLabEx) >= 22000 Then osVersionString = osVersionString.Replace("Windows 10", "Windows 11")
                 End If
                 regKey.Close()
             End If

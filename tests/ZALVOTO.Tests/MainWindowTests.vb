@@ -25,6 +25,10 @@ Public Class MainWindowTests
     Sub OperatingSystem_ShowsProductNameElseEnvironmentVersion()
         WithMachineValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion", "ProductName", "Windows 11 Pro",
                          Sub() WithMainForm(Sub(form) Assert.Equal("Windows 11 Pro", Text(form, "Label16"))))
+        ' Windows 11 still names itself Windows 10 in ProductName; the build tells them apart.
+        WithMachineValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion", "ProductName", "Windows 10 Pro",
+                         Sub() WithMachineValue("SOFTWARE\Microsoft\Windows NT\CurrentVersion", "BuildLabEx", "22621.1.amd64fre.ni_release.220506-1250",
+                                                Sub() WithMainForm(Sub(form) Assert.Equal("Windows 11 Pro", Text(form, "Label16")))))
         WithMainForm(Sub(form) Assert.Equal(Environment.OSVersion.Version.ToString(), Text(form, "Label16")))
     End Sub
 
