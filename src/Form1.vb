@@ -457,7 +457,11 @@ Public Class Form1
     End Sub
 
     Private Sub OutlookToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OutlookToolStripMenuItem1.Click
-        Process.Start("outlook.exe")
+        Try
+            Process.Start("outlook.exe")
+        Catch ex As Exception
+            MessageBox.Show("Fehler beim Starten von Outlook: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub DeineForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load

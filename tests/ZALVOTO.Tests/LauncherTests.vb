@@ -65,8 +65,16 @@ Public Class LauncherTests
     <InlineData("Button6", "Fehler beim Starten des RustDesk: ")>
     <InlineData("LinkLabel2", "Fehler beim Öffnen des Mailprogramms: ")>
     <InlineData("LinkLabel1", "Die Webseite konnte nicht geöffnet werden: ")>
+    <InlineData("OutlookToolStripMenuItem1", "Fehler beim Starten von Outlook: ")>
     Sub Control_WithoutItsProgram_ShowsError(control As String, message As String)
-        WithMainForm(Sub(form) Assert.StartsWith(message, MessageOf(Sub() Click(form, control))))
+        ' Without stubs/bin, first on PATH, as on a PC that lacks the program.
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", path.Substring(path.IndexOf(IO.Path.PathSeparator) + 1))
+        Try
+            WithMainForm(Sub(form) Assert.StartsWith(message, MessageOf(Sub() Click(form, control))))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
     End Sub
 
     <Fact>
