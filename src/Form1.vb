@@ -483,20 +483,21 @@ Public Class Form1
     End Sub
     Private Sub TimerRAM_Tick(sender As Object, e As EventArgs) Handles TimerRAM.Tick
         Try
-            Dim searcher As New ManagementObjectSearcher("SELECT TotalVisibleMemorySize, FreePhysicalMemory FROM Win32_OperatingSystem")
-            ' Win32_OperatingSystem has a single instance, so the label is written once per tick.
-            For Each mem As ManagementObject In searcher.Get()
-                ' Both WMI values are in kilobytes, so two divisions by 1024 give GB. "/" yields
-                ' Double and keeps the fraction. Example: 16777216 KB shows "16.00".
-                Dim totalRAM As ULong = Convert.ToUInt64(mem("TotalVisibleMemorySize"))
-                Dim freeRAM As ULong = Convert.ToUInt64(mem("FreePhysicalMemory"))
+            Using searcher As New ManagementObjectSearcher("SELECT TotalVisibleMemorySize, FreePhysicalMemory FROM Win32_OperatingSystem"), results = searcher.Get()
+                ' Win32_OperatingSystem has a single instance, so the label is written once per tick.
+                For Each mem As ManagementObject In results
+                    ' Both WMI values are in kilobytes, so two divisions by 1024 give GB. "/" yields
+                    ' Double and keeps the fraction. Example: 16777216 KB shows "16.00".
+                    Dim totalRAM As ULong = Convert.ToUInt64(mem("TotalVisibleMemorySize"))
+                    Dim freeRAM As ULong = Convert.ToUInt64(mem("FreePhysicalMemory"))
 
-                ' In GB umrechnen
-                Dim totalGB As Double = totalRAM / 1024 / 1024
-                Dim freeGB As Double = freeRAM / 1024 / 1024
+                    ' In GB umrechnen
+                    Dim totalGB As Double = totalRAM / 1024 / 1024
+                    Dim freeGB As Double = freeRAM / 1024 / 1024
 
-                ToolStripLabel6.Text = String.Format("{0:0.00} GB frei von {1:0.00} GB", freeGB, totalGB)
-            Next
+                    ToolStripLabel6.Text = String.Format("{0:0.00} GB frei von {1:0.00} GB", freeGB, totalGB)
+                Next
+            End Using
         Catch ex As Exception
             ToolStripLabel6.Text = "RAM: Fehler"
         End Try

@@ -5,6 +5,7 @@
 
 ''' <summary>Runs one WQL query: SELECT ... FROM class [WHERE Property='value'].</summary>
 Public Class ManagementObjectSearcher
+    Inherits ComponentModel.Component
 
     Private ReadOnly query As String
 
@@ -107,9 +108,14 @@ End Class
 
 Public Class ManagementObjectCollection
     Inherits ObjectModel.ReadOnlyCollection(Of ManagementObject)
+    Implements IDisposable
 
     Friend Sub New(objects As IList(Of ManagementObject))
         MyBase.New(objects)
+    End Sub
+
+    ' Holds nothing to release here: the objects are plain values.
+    Public Sub Dispose() Implements IDisposable.Dispose
     End Sub
 
 End Class
