@@ -476,8 +476,7 @@ Public Class Form1
 
     Private Sub TimerUptime_Tick(sender As Object, e As EventArgs) Handles TimerUptime.Tick
 
-        ' Stopwatch's timestamp counts from boot in a 64-bit value, so it does not wrap after about
-        ' 24.9 days as the 32-bit Environment.TickCount does. Example: 90061 s shows "1d 01:01:01".
+        ' Stopwatch's timestamp counts the time since boot. Example: 90061 s shows "1d 01:01:01".
         Dim uptime = TimeSpan.FromSeconds(Stopwatch.GetTimestamp() / Stopwatch.Frequency)
         ToolStripLabel5.Text = $"{uptime.Days}d {uptime.Hours:00}:{uptime.Minutes:00}:{uptime.Seconds:00}"
     End Sub
