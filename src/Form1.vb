@@ -283,7 +283,7 @@ Public Class Form1
     ''' A further handler of MyBase.Load. It primes the counter and sets the CPU refresh to one
     ''' second.
     ''' </summary>
-    Private Sub Hardwareuebersicht_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CpuTimer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The first NextValue of a rate counter returns 0 because there is no earlier sample. This
         ' call sets that baseline, so the first timer tick already shows a real value.
         cpuCounter.NextValue()
@@ -464,7 +464,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub DeineForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub UptimeRamDiskTimers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' RAM, disk and uptime each have their own timer, all set to one second.
         TimerUptime.Interval = 1000
         TimerUptime.Start()
