@@ -409,7 +409,7 @@ Public Class Form1
                 ' GetOwner writes its out parameters back into the passed array: index 0 gets the
                 ' user name and index 1 the domain. New String(1) has two elements because VB
                 ' takes the upper bound, not the length.
-                outlookProcess.InvokeMethod("GetOwner", CType(ownerArgs, Object()))
+                outlookProcess.InvokeMethod("GetOwner", ownerArgs)
 
                 Dim fullOwner As String = ownerArgs(1) & "\" & ownerArgs(0) 'Domäne\Benutzer
                 If fullOwner.ToLower() = currentUser Then
