@@ -35,16 +35,14 @@ Public Class Form1
 
         ' Computername
         Try
-            Dim computerName = System.Environment.MachineName
-            Label2.Text = computerName
+            Label2.Text = System.Environment.MachineName
         Catch ex As Exception
             Label2.Text = "-" & ex.Message
         End Try
 
         ' Domain
         Try
-            Dim domainName = System.Environment.UserDomainName
-            Label15.Text = domainName
+            Label15.Text = System.Environment.UserDomainName
         Catch ex As Exception
             Label15.Text = "-" & ex.Message
         End Try
@@ -65,8 +63,7 @@ Public Class Form1
 
         ' Benutzername
         Try
-            Dim userName = System.Environment.UserName
-            Label12.Text = userName
+            Label12.Text = System.Environment.UserName
         Catch ex As Exception
             Label12.Text = "-" & ex.Message
         End Try
@@ -80,7 +77,6 @@ Public Class Form1
             Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion")
             If regKey IsNot Nothing Then
                 Dim productName = regKey.GetValue("ProductName")
-                Dim releaseId = regKey.GetValue("ReleaseId")
                 Dim buildLabEx = regKey.GetValue("BuildLabEx")
                 If productName IsNot Nothing Then
                     osVersionString = productName.ToString()
@@ -417,8 +413,7 @@ Public Class Form1
                     ' leaves the loop and the catch below shows it. Instances later in the list
                     ' then stay open.
                     Dim pid As Integer = Convert.ToInt32(outlookProcess("ProcessId"))
-                    Dim p As Process = Process.GetProcessById(pid)
-                    p.Kill()
+                    Process.GetProcessById(pid).Kill()
                     killed = True
                 End If
             Next
